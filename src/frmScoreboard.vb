@@ -350,14 +350,14 @@ Partial Friend Class frmScoreboard
         ' shown.
         If ErrFlag = False Then
             TotalCost = UC1Cost + UC2Cost + UC3Cost + UC4Cost + UC5Cost
-            ' lblTitle receives the total cost and Label7 the user clicks.
-            lblTitle.Text = TotalCost.ToString()
+            ' Label7 (beside "Ad Cost:") receives the total cost and lblTitle (beside "User Clicks:") the user clicks.
+            Label7.Text = TotalCost.ToString()
 
             ' Clicks use only each site's duration times a per-site factor (15, 10, 8, 8 and 12
             ' per hour). Banner and start time do not change them, so W1 alone for 4 hours gives
             ' 60.
             UserClicks = (Duration1 * 15) + (Duration2 * 10) + (Duration3 * 8) + (Duration4 * 8) + (Duration5 * 12)
-            Label7.Text = UserClicks.ToString()
+            lblTitle.Text = UserClicks.ToString()
         End If
 
     End Sub

@@ -1,0 +1,49 @@
+' All form tests stay in this one class: Mono's Windows Forms crashes when two classes create forms in parallel.
+' No test may reach a MsgBox (every error path of Compute opens one and waits for OK).
+Public Class FormTests
+
+	Private Function ShownForm() As Project1.frmScoreboard
+		Dim form As New Project1.frmScoreboard()
+		form.Show()
+		Return form
+	End Function
+
+	<Fact>
+	Public Sub Compute_OneSite_ShowsClicksAndCostBesideTheirLabels()
+		Using form = ShownForm()
+			form.W1.Checked = True : form.B1.SelectedItem = "1" : form.St1.Text = "6" : form.D1.Text = "4"
+			form.btnComp.PerformClick()
+			Assert.Equal("60", form.lblTitle.Text)
+			Assert.Equal("27900", form.Label7.Text)
+		End Using
+	End Sub
+
+	<Fact>
+	Public Sub Compute_TwoSitesAcrossBandEdges_AddsEachBandAtItsRate()
+		Using form = ShownForm()
+			form.W1.Checked = True : form.B1.SelectedItem = "1" : form.St1.Text = "6" : form.D1.Text = "4"
+			form.W3.Checked = True : form.B3.SelectedItem = "6" : form.St3.Text = "14" : form.D3.Text = "6"
+			form.btnComp.PerformClick()
+			Assert.Equal("108", form.lblTitle.Text)
+			Assert.Equal("78500", form.Label7.Text)
+		End Using
+	End Sub
+
+	<Fact>
+	Public Sub Reset_ClearsResultsAndInputs_SoComputeGivesZero()
+		Using form = ShownForm()
+			form.W1.Checked = True : form.B1.SelectedItem = "1" : form.St1.Text = "6" : form.D1.Text = "4"
+			form.btnComp.PerformClick()
+			form.Button1.PerformClick()
+			Assert.Equal("", form.lblTitle.Text)
+			Assert.Equal("", form.Label7.Text)
+			Assert.False(form.W1.Checked)
+			Assert.Equal(-1, form.B1.SelectedIndex)
+			Assert.Equal("", form.St1.Text)
+			Assert.Equal("", form.D1.Text)
+			form.btnComp.PerformClick()
+			Assert.Equal("0", form.lblTitle.Text)
+			Assert.Equal("0", form.Label7.Text)
+		End Using
+	End Sub
+End Class
