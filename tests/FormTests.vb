@@ -2,16 +2,17 @@
 ' No test may reach a MsgBox (every error path of Compute opens one and waits for OK).
 Public Class FormTests
 
-	Private Function ShownForm() As Project1.frmScoreboard
+	' Shows the real form with W1 planned: banner 1, start 6, duration 4.
+	Private Function FormWithW1Planned() As Project1.frmScoreboard
 		Dim form As New Project1.frmScoreboard()
 		form.Show()
+		form.W1.Checked = True : form.B1.SelectedItem = "1" : form.St1.Text = "6" : form.D1.Text = "4"
 		Return form
 	End Function
 
 	<Fact>
 	Public Sub Compute_OneSite_ShowsClicksAndCostBesideTheirLabels()
-		Using form = ShownForm()
-			form.W1.Checked = True : form.B1.SelectedItem = "1" : form.St1.Text = "6" : form.D1.Text = "4"
+		Using form = FormWithW1Planned()
 			form.btnComp.PerformClick()
 			Assert.Equal("60", form.lblTitle.Text)
 			Assert.Equal("27900", form.Label7.Text)
@@ -20,8 +21,7 @@ Public Class FormTests
 
 	<Fact>
 	Public Sub Compute_TwoSitesAcrossBandEdges_AddsEachBandAtItsRate()
-		Using form = ShownForm()
-			form.W1.Checked = True : form.B1.SelectedItem = "1" : form.St1.Text = "6" : form.D1.Text = "4"
+		Using form = FormWithW1Planned()
 			form.W3.Checked = True : form.B3.SelectedItem = "6" : form.St3.Text = "14" : form.D3.Text = "6"
 			form.btnComp.PerformClick()
 			Assert.Equal("108", form.lblTitle.Text)
@@ -31,8 +31,7 @@ Public Class FormTests
 
 	<Fact>
 	Public Sub Reset_ClearsResultsAndInputs_SoComputeGivesZero()
-		Using form = ShownForm()
-			form.W1.Checked = True : form.B1.SelectedItem = "1" : form.St1.Text = "6" : form.D1.Text = "4"
+		Using form = FormWithW1Planned()
 			form.btnComp.PerformClick()
 			form.Button1.PerformClick()
 			Assert.Equal("", form.lblTitle.Text)
