@@ -22,7 +22,7 @@ Partial Class frmScoreboard
     Public WithEvents lblHalf As System.Windows.Forms.Label
 	Public WithEvents lblHome As System.Windows.Forms.Label
 	Public WithEvents lblVisitor As System.Windows.Forms.Label
-	Public WithEvents lblTitle As System.Windows.Forms.Label
+	Public WithEvents lblUserClicks As System.Windows.Forms.Label
 	'NOTE: The following procedure is required by the Windows Form Designer
 	'It can be modified using the Windows Form Designer.
 	'Do not modify it using the code editor.
@@ -33,7 +33,7 @@ Partial Class frmScoreboard
 		Me.lblHalf = New System.Windows.Forms.Label
 		Me.lblHome = New System.Windows.Forms.Label
 		Me.lblVisitor = New System.Windows.Forms.Label
-		Me.lblTitle = New System.Windows.Forms.Label
+		Me.lblUserClicks = New System.Windows.Forms.Label
 		Me.W1 = New System.Windows.Forms.CheckBox
 		Me.W2 = New System.Windows.Forms.CheckBox
 		Me.W3 = New System.Windows.Forms.CheckBox
@@ -105,17 +105,17 @@ Partial Class frmScoreboard
 		Me.lblVisitor.Size = New System.Drawing.Size(53, 25)
 		Me.lblVisitor.TabIndex = 1
 		Me.lblVisitor.TextAlign = System.Drawing.ContentAlignment.TopCenter
-		Me.lblTitle.BackColor = System.Drawing.Color.White
-		Me.lblTitle.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-		Me.lblTitle.Cursor = System.Windows.Forms.Cursors.Default
-		Me.lblTitle.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.lblTitle.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
-		Me.lblTitle.Location = New System.Drawing.Point(232, 289)
-		Me.lblTitle.Name = "lblTitle"
-		Me.lblTitle.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me.lblTitle.Size = New System.Drawing.Size(130, 33)
-		Me.lblTitle.TabIndex = 0
-		Me.lblTitle.TextAlign = System.Drawing.ContentAlignment.TopCenter
+		Me.lblUserClicks.BackColor = System.Drawing.Color.White
+		Me.lblUserClicks.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+		Me.lblUserClicks.Cursor = System.Windows.Forms.Cursors.Default
+		Me.lblUserClicks.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.lblUserClicks.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+		Me.lblUserClicks.Location = New System.Drawing.Point(232, 289)
+		Me.lblUserClicks.Name = "lblUserClicks"
+		Me.lblUserClicks.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.lblUserClicks.Size = New System.Drawing.Size(130, 33)
+		Me.lblUserClicks.TabIndex = 0
+		Me.lblUserClicks.TextAlign = System.Drawing.ContentAlignment.TopCenter
 		Me.W1.AutoSize = True
 		Me.W1.Location = New System.Drawing.Point(148, 55)
 		Me.W1.Name = "W1"
@@ -333,7 +333,7 @@ Partial Class frmScoreboard
 		Me.Controls.Add(Me.lblHalf)
 		Me.Controls.Add(Me.lblHome)
 		Me.Controls.Add(Me.lblVisitor)
-		Me.Controls.Add(Me.lblTitle)
+		Me.Controls.Add(Me.lblUserClicks)
 		Me.Cursor = System.Windows.Forms.Cursors.Default
 		Me.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.Location = New System.Drawing.Point(263, 198)

@@ -41,7 +41,7 @@ Partial Friend Class frmScoreboard
 
         ' Both outputs are blanked first so a run that fails leaves them empty instead of showing
         ' the previous result.
-        lblTitle.Text = ""
+        lblUserClicks.Text = ""
         Label7.Text = ""
 
         'To check if a banner was selected more than once
@@ -350,14 +350,14 @@ Partial Friend Class frmScoreboard
         ' shown.
         If ErrFlag = False Then
             TotalCost = UC1Cost + UC2Cost + UC3Cost + UC4Cost + UC5Cost
-            ' Label7 (beside "Ad Cost:") receives the total cost and lblTitle (beside "User Clicks:") the user clicks.
+            ' Label7 (beside "Ad Cost:") receives the total cost and lblUserClicks (beside "User Clicks:") the user clicks.
             Label7.Text = TotalCost.ToString()
 
             ' Clicks use only each site's duration times a per-site factor (15, 10, 8, 8 and 12
             ' per hour). Banner and start time do not change them, so W1 alone for 4 hours gives
             ' 60.
             UserClicks = (Duration1 * 15) + (Duration2 * 10) + (Duration3 * 8) + (Duration4 * 8) + (Duration5 * 12)
-            lblTitle.Text = UserClicks.ToString()
+            lblUserClicks.Text = UserClicks.ToString()
         End If
 
     End Sub
@@ -386,7 +386,7 @@ Partial Friend Class frmScoreboard
                     CType(ctl, ComboBox).SelectedIndex = -1
                 End If
                 Label7.Text = ""
-                lblTitle.Text = ""
+                lblUserClicks.Text = ""
             Catch myerror As Exception
 
             End Try
