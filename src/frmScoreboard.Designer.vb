@@ -60,7 +60,7 @@ Partial Class frmScoreboard
 		Me.D5 = New System.Windows.Forms.TextBox
 		Me.Label5 = New System.Windows.Forms.Label
 		Me.Label6 = New System.Windows.Forms.Label
-		Me.Label7 = New System.Windows.Forms.Label
+		Me.lblAdCost = New System.Windows.Forms.Label
 		Me.Label8 = New System.Windows.Forms.Label
 		Me.Button1 = New System.Windows.Forms.Button
 		Me.SuspendLayout()
@@ -269,17 +269,17 @@ Partial Class frmScoreboard
 		Me.Label6.Size = New System.Drawing.Size(111, 22)
 		Me.Label6.TabIndex = 21
 		Me.Label6.Text = "User Clicks:"
-		Me.Label7.BackColor = System.Drawing.Color.White
-		Me.Label7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-		Me.Label7.Cursor = System.Windows.Forms.Cursors.Default
-		Me.Label7.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.Label7.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
-		Me.Label7.Location = New System.Drawing.Point(232, 342)
-		Me.Label7.Name = "Label7"
-		Me.Label7.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me.Label7.Size = New System.Drawing.Size(130, 33)
-		Me.Label7.TabIndex = 30
-		Me.Label7.TextAlign = System.Drawing.ContentAlignment.TopCenter
+		Me.lblAdCost.BackColor = System.Drawing.Color.White
+		Me.lblAdCost.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+		Me.lblAdCost.Cursor = System.Windows.Forms.Cursors.Default
+		Me.lblAdCost.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.lblAdCost.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+		Me.lblAdCost.Location = New System.Drawing.Point(232, 342)
+		Me.lblAdCost.Name = "lblAdCost"
+		Me.lblAdCost.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.lblAdCost.Size = New System.Drawing.Size(130, 33)
+		Me.lblAdCost.TabIndex = 30
+		Me.lblAdCost.TextAlign = System.Drawing.ContentAlignment.TopCenter
 		Me.Label8.AutoSize = True
 		Me.Label8.BackColor = System.Drawing.SystemColors.Window
 		Me.Label8.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -301,7 +301,7 @@ Partial Class frmScoreboard
 		Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
 		Me.ClientSize = New System.Drawing.Size(526, 401)
 		Me.Controls.Add(Me.Button1)
-		Me.Controls.Add(Me.Label7)
+		Me.Controls.Add(Me.lblAdCost)
 		Me.Controls.Add(Me.Label5)
 		Me.Controls.Add(Me.St5)
 		Me.Controls.Add(Me.St4)
@@ -371,7 +371,7 @@ Partial Class frmScoreboard
 	Friend WithEvents D5 As System.Windows.Forms.TextBox
     Friend WithEvents Label5 As System.Windows.Forms.Label
 	Friend WithEvents Label6 As System.Windows.Forms.Label
-    Public WithEvents Label7 As System.Windows.Forms.Label
+    Public WithEvents lblAdCost As System.Windows.Forms.Label
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents Button1 As System.Windows.Forms.Button
 #End Region 

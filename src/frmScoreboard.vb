@@ -42,7 +42,7 @@ Partial Friend Class frmScoreboard
         ' Both outputs are blanked first so a run that fails leaves them empty instead of showing
         ' the previous result.
         lblUserClicks.Text = ""
-        Label7.Text = ""
+        lblAdCost.Text = ""
 
         'To check if a banner was selected more than once
         Dim CheckString As String : CheckString = ""
@@ -350,8 +350,7 @@ Partial Friend Class frmScoreboard
         ' shown.
         If ErrFlag = False Then
             TotalCost = UC1Cost + UC2Cost + UC3Cost + UC4Cost + UC5Cost
-            ' Label7 (beside "Ad Cost:") receives the total cost and lblUserClicks (beside "User Clicks:") the user clicks.
-            Label7.Text = TotalCost.ToString()
+            lblAdCost.Text = TotalCost.ToString()
 
             ' Clicks use only each site's duration times a per-site factor (15, 10, 8, 8 and 12
             ' per hour). Banner and start time do not change them, so W1 alone for 4 hours gives
@@ -385,7 +384,7 @@ Partial Friend Class frmScoreboard
                 If TypeOf ctl Is ComboBox Then
                     CType(ctl, ComboBox).SelectedIndex = -1
                 End If
-                Label7.Text = ""
+                lblAdCost.Text = ""
                 lblUserClicks.Text = ""
             Catch myerror As Exception
 

@@ -15,7 +15,7 @@ Public Class FormTests
 		Using form = FormWithW1Planned()
 			form.btnComp.PerformClick()
 			Assert.Equal("60", form.lblUserClicks.Text)
-			Assert.Equal("27900", form.Label7.Text)
+			Assert.Equal("27900", form.lblAdCost.Text)
 		End Using
 	End Sub
 
@@ -25,7 +25,7 @@ Public Class FormTests
 			form.W3.Checked = True : form.B3.SelectedItem = "6" : form.St3.Text = "14" : form.D3.Text = "6"
 			form.btnComp.PerformClick()
 			Assert.Equal("108", form.lblUserClicks.Text)
-			Assert.Equal("78500", form.Label7.Text)
+			Assert.Equal("78500", form.lblAdCost.Text)
 		End Using
 	End Sub
 
@@ -35,14 +35,14 @@ Public Class FormTests
 			form.btnComp.PerformClick()
 			form.Button1.PerformClick()
 			Assert.Equal("", form.lblUserClicks.Text)
-			Assert.Equal("", form.Label7.Text)
+			Assert.Equal("", form.lblAdCost.Text)
 			Assert.False(form.W1.Checked)
 			Assert.Equal(-1, form.B1.SelectedIndex)
 			Assert.Equal("", form.St1.Text)
 			Assert.Equal("", form.D1.Text)
 			form.btnComp.PerformClick()
 			Assert.Equal("0", form.lblUserClicks.Text)
-			Assert.Equal("0", form.Label7.Text)
+			Assert.Equal("0", form.lblAdCost.Text)
 		End Using
 	End Sub
 End Class
