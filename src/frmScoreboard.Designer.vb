@@ -62,7 +62,7 @@ Partial Class frmScoreboard
 		Me.Label6 = New System.Windows.Forms.Label
 		Me.lblAdCost = New System.Windows.Forms.Label
 		Me.Label8 = New System.Windows.Forms.Label
-		Me.Button1 = New System.Windows.Forms.Button
+		Me.btnReset = New System.Windows.Forms.Button
 		Me.SuspendLayout()
 		Me.btnComp.BackColor = System.Drawing.SystemColors.Control
 		Me.btnComp.Cursor = System.Windows.Forms.Cursors.Default
@@ -288,19 +288,19 @@ Partial Class frmScoreboard
 		Me.Label8.Size = New System.Drawing.Size(84, 22)
 		Me.Label8.TabIndex = 21
 		Me.Label8.Text = "Ad Cost:"
-		Me.Button1.BackColor = System.Drawing.SystemColors.Control
-		Me.Button1.Location = New System.Drawing.Point(331, 236)
-		Me.Button1.Name = "Button1"
-		Me.Button1.Size = New System.Drawing.Size(86, 35)
-		Me.Button1.TabIndex = 31
-		Me.Button1.Text = "Reset"
-		Me.Button1.UseVisualStyleBackColor = False
+		Me.btnReset.BackColor = System.Drawing.SystemColors.Control
+		Me.btnReset.Location = New System.Drawing.Point(331, 236)
+		Me.btnReset.Name = "btnReset"
+		Me.btnReset.Size = New System.Drawing.Size(86, 35)
+		Me.btnReset.TabIndex = 31
+		Me.btnReset.Text = "Reset"
+		Me.btnReset.UseVisualStyleBackColor = False
 		Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 14.0!)
 		Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
 		Me.BackColor = System.Drawing.Color.White
 		Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
 		Me.ClientSize = New System.Drawing.Size(526, 401)
-		Me.Controls.Add(Me.Button1)
+		Me.Controls.Add(Me.btnReset)
 		Me.Controls.Add(Me.lblAdCost)
 		Me.Controls.Add(Me.Label5)
 		Me.Controls.Add(Me.St5)
@@ -373,6 +373,6 @@ Partial Class frmScoreboard
 	Friend WithEvents Label6 As System.Windows.Forms.Label
     Public WithEvents lblAdCost As System.Windows.Forms.Label
     Friend WithEvents Label8 As System.Windows.Forms.Label
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents btnReset As System.Windows.Forms.Button
 #End Region 
 End Class

@@ -366,7 +366,7 @@ Partial Friend Class frmScoreboard
     ''' results. Emptied text boxes read as 0 through Val. A cleared combo box triggers the
     ''' missing-banner message on the next Compute if its site is checked.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub btnReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReset.Click
         Dim ctl As Control
         For Each ctl In Me.Controls
 

@@ -33,7 +33,7 @@ Public Class FormTests
 	Public Sub Reset_ClearsResultsAndInputs_SoComputeGivesZero()
 		Using form = FormWithW1Planned()
 			form.btnComp.PerformClick()
-			form.Button1.PerformClick()
+			form.btnReset.PerformClick()
 			Assert.Equal("", form.lblUserClicks.Text)
 			Assert.Equal("", form.lblAdCost.Text)
 			Assert.False(form.W1.Checked)
