@@ -34,7 +34,6 @@ Partial Friend Class frmScoreboard
         Dim ErrFlag As Boolean
         ErrFlag = False
         'Reset output values:
-        TotalCost = 0
         UC1Cost = 0 : UC2Cost = 0 : UC3Cost = 0 : UC4Cost = 0 : UC5Cost = 0
         ' Unchecked sites keep duration 0, so they add nothing to UserClicks at the end.
         Duration1 = 0 : Duration2 = 0 : Duration3 = 0 : Duration4 = 0 : Duration5 = 0
